@@ -294,7 +294,7 @@ Partial Public Class Main
 
 #Region "GUI Initiation Procedure"
 
-    Private Sub TCA8418_TABCONTROL_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TCA8418_TABCONTROL_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TCA8418_TABCONTROL.SelectedIndexChanged
         If TCA8418_TABCONTROL.SelectedIndex = 0 Then 'Scan_Processed_Data
             TCA8418_Initi()
             ' The pending event bytes are read and not displayed, so events queued before the tab
@@ -443,7 +443,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub TCA8418_Switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TCA8418_Switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TCA8418_Switch.Click
 
         mPmBusTrans.gpioRead_P3_4(TCA8418_State)
 
@@ -462,7 +462,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub key_lock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub key_lock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles key_lock.Click
         mPmBusTrans.gpioRead_P3_4(TCA8418_State)
         If TCA8418_State = TCA8418_Enable Then
             If TCA8418_LOCKED = True Then
@@ -482,7 +482,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Clear_History_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Clear_History_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clear_History.Click
 
         Button_State_10.Text = "No key was pressed or released"
         Button_State_9.Text = "No key was pressed or released"

@@ -9,7 +9,7 @@ Partial Public Class Main
     ''' Validates all three write fields before any bus traffic. If any field is bad, messages are
     ''' shown and nothing is sent.
     ''' </summary>
-    Private Sub I2C_Write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub I2C_Write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2C_Write.Click
         Dim temp_data_char As Char
         Dim temp_byte As Byte
         Dim dev_addr As Byte
@@ -103,7 +103,7 @@ Partial Public Class Main
             ' The address box holds the 8-bit form, and halving it gives the 7-bit address passed
             ' to the adapter. For example, 0x68 (104) becomes 0x34 (52). One data byte is written
             ' to register com_byte.
-            If mPmBusTrans.i2cWrite(CByte(dev_addr / 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.StsSuccess Then
+            If mPmBusTrans.i2cWrite(CByte(dev_addr / 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.Success Then
                 I2C_Write_Status.Text = "I2C Write Status: Error"
             Else
                 I2C_Write_Status.Text = "I2C Write Status: Success"
@@ -116,7 +116,7 @@ Partial Public Class Main
 
     'Routine to read individual I2C bytes
 
-    Private Sub I2C_Read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub I2C_Read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2C_Read.Click
         Dim temp_data_char As Char
         Dim temp_byte As Byte
         Dim dev_addr As Byte
@@ -179,7 +179,7 @@ Partial Public Class Main
             I2Cread_Com_Byte_BIN.Text = Conv2Bin(com_byte)
 
             ' The 8-bit address is halved the same way as in the write path.
-            If mPmBusTrans.i2cRead(CByte(dev_addr / 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.StsSuccess Then
+            If mPmBusTrans.i2cRead(CByte(dev_addr / 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.Success Then
                 I2C_Read_Status.Text = "I2C Read Status: Error"
             Else
                 I2C_Read_Status.Text = "I2C Read Status: Success"
