@@ -69,8 +69,9 @@ Namespace Global.USB_Adapter_Driver
 
         ' A key event register empties when read, as the chip's event FIFO does.
         Private Shared Function readRegister(ByVal register As Integer) As Byte
-            readRegister = registers(register)
+            Dim value As Byte = registers(register)
             If register >= FIRST_EVENT_REGISTER And register <= LAST_EVENT_REGISTER Then registers(register) = 0
+            Return value
         End Function
 
     End Class
