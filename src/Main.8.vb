@@ -72,7 +72,7 @@ Partial Public Class Main
         key_map(49) = "+"
         key_map(50) = "`"
         key_map(51) = "-"
-        key_map(52) = "+"
+        key_map(52) = "="
         key_map(53) = "{"
         key_map(54) = "}"
         key_map(55) = "|"

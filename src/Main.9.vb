@@ -100,10 +100,10 @@ Partial Public Class Main
             I2Cwrite_Com_Byte_BIN.Text = Conv2Bin(com_byte)
             I2Cwrite_Dat_Byte_HEX.Text = Hex(data_byte).PadLeft(2, "0"c)
 
-            ' The address box holds the 8-bit form, and halving it gives the 7-bit address passed
-            ' to the adapter. For example, 0x68 (104) becomes 0x34 (52). One data byte is written
-            ' to register com_byte.
-            If mPmBusTrans.i2cWrite(CByte(dev_addr / 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.Success Then
+            ' The address box holds the 8-bit form, and integer halving (dropping the R/W bit) gives
+            ' the 7-bit address passed to the adapter. For example, 0x68 (104) and 0x69 (105) become
+            ' 0x34 (52). One data byte is written to register com_byte.
+            If mPmBusTrans.i2cWrite(CByte(dev_addr \ 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.Success Then
                 I2C_Write_Status.Text = "I2C Write Status: Error"
             Else
                 I2C_Write_Status.Text = "I2C Write Status: Success"
@@ -179,7 +179,7 @@ Partial Public Class Main
             I2Cread_Com_Byte_BIN.Text = Conv2Bin(com_byte)
 
             ' The 8-bit address is halved the same way as in the write path.
-            If mPmBusTrans.i2cRead(CByte(dev_addr / 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.Success Then
+            If mPmBusTrans.i2cRead(CByte(dev_addr \ 2), com_byte, 1, data_byte) <> USB_Adapter_Driver.USB_Adapter.Status.Success Then
                 I2C_Read_Status.Text = "I2C Read Status: Error"
             Else
                 I2C_Read_Status.Text = "I2C Read Status: Success"

@@ -491,12 +491,12 @@ Partial Public Class Main
     ''' the current code page. Passing Nothing for lpClassName matches on the window title alone,
     ''' and the result is zero when no top-level window matches.
     ''' </summary>
-    Public Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Long
+    Public Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr
     ''' <summary>
     ''' Implicitly Shared like FindWindow. SendMessage is synchronous: it does not return until the
     ''' target window's procedure has handled the message, so a target window that stops responding
     ''' also stalls the caller.
     ''' </summary>
-    Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As Long, ByVal wMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+    Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
 
 End Class

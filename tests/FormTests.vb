@@ -273,6 +273,11 @@ Public Class FormTests
         Click("I2C_Write")
         Assert.Equal("I2C Write Status: Error", Text("I2C_Write_Status"))
         Assert.Equal(0, Reg(&H2B))
+
+        Find(Of TextBox)("I2Cwrite_DEV_ADDR_HEX").Text = "67"
+        Click("I2C_Write")
+        Assert.Equal("I2C Write Status: Error", Text("I2C_Write_Status"))
+        Assert.Equal(0, Reg(&H2B))
     End Sub
 
     <Fact>
@@ -292,6 +297,10 @@ Public Class FormTests
         Assert.Equal("I2C Read Status: Success", Text("I2C_Read_Status"))
 
         Find(Of TextBox)("I2Cread_DEV_ADDR_HEX").Text = "70"
+        Click("I2C_Read")
+        Assert.Equal("I2C Read Status: Error", Text("I2C_Read_Status"))
+
+        Find(Of TextBox)("I2Cread_DEV_ADDR_HEX").Text = "67"
         Click("I2C_Read")
         Assert.Equal("I2C Read Status: Error", Text("I2C_Read_Status"))
     End Sub
