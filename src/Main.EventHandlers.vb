@@ -281,9 +281,9 @@ Partial Public Class Main
         End If
 
         mstrMessage &= System.Environment.NewLine
-        mstrMessage &= "GUI Version: " & "1.13" & System.Environment.NewLine
+        mstrMessage &= "GUI Version: " & BUILD_VERSION & System.Environment.NewLine
         mstrMessage &= "GUI Author: Example Labs, Jordan Sample" & System.Environment.NewLine
-        mstrMessage &= "Build Date: " & "20-Jun-08"
+        mstrMessage &= "Build Date: " & BUILD_DATE
 
         MessageBox.Show(mstrMessage, "About", MessageBoxButtons.OK, _
           MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, _
