@@ -128,22 +128,15 @@ Partial Public Class Main
 
     Public Function Conv2Bin(ByVal hex_num As Byte) As String
 
-        Dim tempstring As String
-
         ' This shows the byte as eight binary digits, so 5 is shown as "00000101".
-        tempstring = Convert.ToString(hex_num, 2).PadLeft(8, "0"c) 'Convert hex into binary and fills the blank with 0
-
-        Return (tempstring)
+        Return Convert.ToString(hex_num, 2).PadLeft(8, "0"c) 'Convert hex into binary and fills the blank with 0
 
     End Function
 
     Public Function Conv2Hex(ByVal hex_num As Byte) As String
 
-        Dim temp_hex As String
-        temp_hex = "0x"
         ' This always gives two hex digits after "0x", so 10 is shown as "0x0A".
-        temp_hex = temp_hex & Hex(hex_num).PadLeft(2, "0"c)
-        Return (temp_hex)
+        Return "0x" & Hex(hex_num).PadLeft(2, "0"c)
 
     End Function
 
@@ -235,7 +228,7 @@ Partial Public Class Main
 
         If data > 0 Then
 
-            flag = CType(data And &H80, Byte) 'Obtain the push and released information from MSB:1 push and 0 for released
+            flag = data And &H80 'Obtain the push and released information from MSB:1 push and 0 for released
             Button_date = data And &H7F 'Obtain the button information, so the button push is matched to date
 
             tempstring = Convert.ToString(Button_date).PadLeft(2, "0"c)
@@ -313,7 +306,7 @@ Partial Public Class Main
             ' register address, so each byte lands in the row with the same number.
             mPmBusTrans.i2cRead_auto(TCA8418_EVM, 0, 48, TCA8418_Reg)
             For index = 0 To 47
-                write2RegTab(TCA8418_Reg(index), CType(index, Byte))
+                write2RegTab(TCA8418_Reg(index), index)
             Next
         End If
     End Sub
@@ -371,24 +364,24 @@ Partial Public Class Main
     End Sub
 
     Private Sub TCA8418_Initi()
-        mPmBusTrans.i2cWrite(TCA8418_EVM, CFG_01h, 1, CType(&HFF, Byte)) 'Enable the Key pad mode and open all the pullup disable bit KP GPI Register
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO1_1Dh, 1, CType(&HFF, Byte))
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO2_1Eh, 1, CType(&HFF, Byte))
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO3_1Fh, 1, CType(&HFF, Byte))
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_LCK_TMR, 1, CType(&HFF, Byte)) 'Maxmize the Lock Timer
+        mPmBusTrans.i2cWrite(TCA8418_EVM, CFG_01h, 1, &HFF) 'Enable the Key pad mode and open all the pullup disable bit KP GPI Register
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO1_1Dh, 1, &HFF)
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO2_1Eh, 1, &HFF)
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO3_1Fh, 1, &HFF)
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_LCK_TMR, 1, &HFF) 'Maxmize the Lock Timer
         ' Key codes 9 and 10 are the two unlock keys. With key_map these are the keys that type
         ' "8" and "9".
-        mPmBusTrans.i2cWrite(TCA8418_EVM, UNLOCK1, 1, CType(&H9, Byte)) 'Set the unlock keys
-        mPmBusTrans.i2cWrite(TCA8418_EVM, UNLOCK2, 1, CType(&HA, Byte))
+        mPmBusTrans.i2cWrite(TCA8418_EVM, UNLOCK1, 1, &H9) 'Set the unlock keys
+        mPmBusTrans.i2cWrite(TCA8418_EVM, UNLOCK2, 1, &HA)
 
     End Sub
 
     Private Sub TCA8418_GPIO_Initi()
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO1_1Dh, 1, CType(63, Byte)) 'Turn the Pin 0 to 5 to GPIO Mode in Keypad GPIO register
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO2_1Eh, 1, CType(255, Byte)) 'Turn the Pin 8 to 15 to GPIO Mode in Keypad GPIO register
-        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO3_1Fh, 1, CType(0, Byte)) 'Turn the Pin 16 & 17 to GPIO Mode in Keypad GPIO register
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO1_1Dh, 1, 63) 'Turn the Pin 0 to 5 to GPIO Mode in Keypad GPIO register
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO2_1Eh, 1, 255) 'Turn the Pin 8 to 15 to GPIO Mode in Keypad GPIO register
+        mPmBusTrans.i2cWrite(TCA8418_EVM, KP_GPIO3_1Fh, 1, 0) 'Turn the Pin 16 & 17 to GPIO Mode in Keypad GPIO register
         ' The value 3 sets bits 0 and 1, which are the two bits that C8_Out and C9_Out toggle.
-        mPmBusTrans.i2cWrite(TCA8418_EVM, GPIO_DIR3, 1, CType(3, Byte)) 'Configure GPIO Pin GPI_S81 as Input
+        mPmBusTrans.i2cWrite(TCA8418_EVM, GPIO_DIR3, 1, 3) 'Configure GPIO Pin GPI_S81 as Input
 
     End Sub
 
@@ -398,14 +391,13 @@ Partial Public Class Main
 
     Private Function Key_Lock_State(ByRef locked As Boolean) As Boolean
 
-        Dim temp, lock_status As Byte
+        Dim lock_status As Byte
 
         mPmBusTrans.i2cRead(TCA8418_EVM, KEY_LCK_EC_STAT, 1, lock_status)
         ' Only bit 5 (0x20) of the lock status byte decides the result. For example, 0x25 reports
         ' locked and 0x05 reports unlocked. The result is written to the caller's variable as well
         ' as returned.
-        temp = CType(lock_status And &H20S, Byte)
-        If temp = &H20 Then
+        If (lock_status And &H20) = &H20 Then
             locked = True
         Else
             locked = False
@@ -473,7 +465,7 @@ Partial Public Class Main
                 TCA8418_LOCKED = True
                 ' Writing 0x40 requests the lock. The flag is set here without reading the chip,
                 ' and the timer then follows the chip's own lock bit through Key_Lock_State.
-                mPmBusTrans.i2cWrite(TCA8418_EVM, KEY_LCK_EC_STAT, 1, &H40S)
+                mPmBusTrans.i2cWrite(TCA8418_EVM, KEY_LCK_EC_STAT, 1, &H40)
                 TCA8418_Lock_state.Text = "TCA8418 Is LOCKED"
             End If
         Else
@@ -574,11 +566,11 @@ Partial Public Class Main
             ' Only bit 5 (0x20) is tested. The write then replaces the whole register with 0xDF,
             ' which is every bit except 0x20, or with 0xFF. Any other bits read back are not
             ' preserved.
-            If (TCA8418_Reg(CFG_01h) And &H20S) = &H20 Then 'Enable Overflow_mode and open keypad function
-                mPmBusTrans.i2cWrite(TCA8418_EVM, CFG_01h, 1, CType(&HDFS, Byte))
+            If (TCA8418_Reg(CFG_01h) And &H20) = &H20 Then 'Enable Overflow_mode and open keypad function
+                mPmBusTrans.i2cWrite(TCA8418_EVM, CFG_01h, 1, &HDF)
                 Overflow_Status.Text = "Overflow Mode Is Now Off"
             Else
-                mPmBusTrans.i2cWrite(TCA8418_EVM, CFG_01h, 1, CType(&HFFS, Byte))
+                mPmBusTrans.i2cWrite(TCA8418_EVM, CFG_01h, 1, &HFF)
                 Overflow_Status.Text = "Overflow Mode Is Now On"
             End If
         Else
@@ -642,7 +634,7 @@ Partial Public Class Main
             Else
                 I2C_Read_All_Status.Text = "I2C Read All Status: Success"
                 For index = 0 To 47
-                    write2RegTab(TCA8418_Reg(index), CType(index, Byte))
+                    write2RegTab(TCA8418_Reg(index), index)
                 Next
             End If
             Scan_Timer.Start()
