@@ -158,7 +158,7 @@ Partial Public Class Main
     Public Sub pushGUIButton(ByVal data As Byte)
         Dim flag As Integer
         Dim Button As Button
-        Dim button_date As Integer
+        Dim button_number As Integer
         Dim char1, char2 As Char
         Dim tempstring As String
         Dim tempflag As String
@@ -170,11 +170,11 @@ Partial Public Class Main
             ' A FIFO byte holds the key number in the low seven bits and the press state in bit 7.
             ' For example, 0x85 is key 5 pressed and 0x05 is key 5 released.
             flag = data And &H80 'Obtain the push and released information from MSB:1 push and 0 for released
-            button_date = data And &H7F 'Obtain the button information, so the button push is matched to date
+            button_number = data And &H7F 'Obtain the button information, so the button push is matched to its number
 
             ' The key number is formatted as two decimal digits to match the control names. Key 5
             ' becomes "05", so it finds the button "key05".
-            tempstring = Convert.ToString(button_date).PadLeft(2, "0"c)
+            tempstring = Convert.ToString(button_number).PadLeft(2, "0"c)
             char1 = GetChar(tempstring, 1)
             char2 = GetChar(tempstring, 2)
             Button = CType(GroupBox_Keypad.Controls("key" & char1 & char2), Button)
@@ -185,10 +185,10 @@ Partial Public Class Main
 
                 ' Codes 1 to 79 append their key_map character, so key 5 adds "4". Code 80 deletes
                 ' the last character. Higher codes only change the button style.
-                If button_date < 80 Then
-                    mstrDisplay = mstrDisplay & key_map(button_date)
+                If button_number < 80 Then
+                    mstrDisplay = mstrDisplay & key_map(button_number)
                     Me.lblDisplay.Text = mstrDisplay
-                ElseIf button_date = 80 Then
+                ElseIf button_number = 80 Then
                     ' The empty check keeps Left from being asked for a length of -1 when there is
                     ' nothing left to delete.
                     If Len(mstrDisplay) <= 0 Then
@@ -221,7 +221,7 @@ Partial Public Class Main
     End Sub
     Public Sub Overflow_Key(ByRef data As Byte)
         Dim flag As Byte
-        Dim Button_date As Integer
+        Dim button_number As Integer
         Dim char1, char2 As Char
         Dim tempstring As String
         Dim tempflag As String
@@ -229,9 +229,9 @@ Partial Public Class Main
         If data > 0 Then
 
             flag = data And &H80 'Obtain the push and released information from MSB:1 push and 0 for released
-            Button_date = data And &H7F 'Obtain the button information, so the button push is matched to date
+            button_number = data And &H7F 'Obtain the button information, so the button push is matched to its number
 
-            tempstring = Convert.ToString(Button_date).PadLeft(2, "0"c)
+            tempstring = Convert.ToString(button_number).PadLeft(2, "0"c)
             char1 = GetChar(tempstring, 1)
             char2 = GetChar(tempstring, 2)
             If flag = &H80 Then 'There is a button pressed

@@ -1,7 +1,7 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-#Region "I2c Write/Read Fuctions"
+#Region "I2c Write/Read Functions"
 
     'Routine to write individual I2C bytes
 

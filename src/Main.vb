@@ -2,7 +2,7 @@ Imports System.Threading
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-#Region "EVM_Varibale_Deceleration"
+#Region "EVM_Variable_Declaration"
 
     ''' <summary>
     ''' Starts as Nothing. The &amp; operator treats Nothing as an empty string, but a member call
