@@ -1,12 +1,5 @@
 Option Strict On
 
-Imports System.ComponentModel
-Imports System.Drawing.Imaging
-Imports System.Runtime.InteropServices
-Imports System.Runtime.CompilerServices
-Imports Microsoft.VisualBasic
-Imports System.Convert
-
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,4 @@
 Option Explicit On
-Imports System.Runtime.InteropServices
 
 Partial Public Class Main
     Inherits System.Windows.Forms.Form

@@ -1,10 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Threading
-Imports Microsoft.Win32
-Imports System.runtime.serialization
-
 Partial Public Class Main
 	Inherits System.Windows.Forms.Form
 
