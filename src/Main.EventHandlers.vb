@@ -160,7 +160,7 @@ Partial Public Class Main
         Dim button_number As Integer
         Dim char1, char2 As Char
         Dim tempstring As String
-        Dim tempflag As String
+        Dim state_text As String
 
         ' A zero byte is an empty FIFO slot and is ignored, which is why key_map index 0 is never
         ' used.
@@ -179,7 +179,7 @@ Partial Public Class Main
             Button = CType(GroupBox_Keypad.Controls("key" & char1 & char2), Button)
 
             If flag = &H80 Then 'There is a button pressed
-                tempflag = " was pressed"
+                state_text = " was pressed"
                 Button.FlatStyle = FlatStyle.Flat
 
                 ' Codes 1 to 79 append their key_map character, so key 5 adds "4". Code 80 deletes
@@ -199,7 +199,7 @@ Partial Public Class Main
                 End If
 
             Else 'Button is released
-                tempflag = " was released"
+                state_text = " was released"
                 Button.FlatStyle = FlatStyle.Standard
             End If
 
@@ -212,7 +212,7 @@ Partial Public Class Main
             Button_State_4.Text = Button_State_3.Text
             Button_State_3.Text = Button_State_2.Text
             Button_State_2.Text = Button_State_1.Text
-            Button_State_1.Text = "button " & char1 & char2 & tempflag
+            Button_State_1.Text = "button " & char1 & char2 & state_text
 
 
         End If
@@ -223,7 +223,7 @@ Partial Public Class Main
         Dim button_number As Integer
         Dim char1, char2 As Char
         Dim tempstring As String
-        Dim tempflag As String
+        Dim state_text As String
 
         If data > 0 Then
 
@@ -234,9 +234,9 @@ Partial Public Class Main
             char1 = GetChar(tempstring, 1)
             char2 = GetChar(tempstring, 2)
             If flag = &H80 Then 'There is a button pressed
-                tempflag = " was pressed"
+                state_text = " was pressed"
             Else 'Button is released
-                tempflag = " was released"
+                state_text = " was released"
             End If
             ' This works the same way as the main history shift, but on the second list, which
             ' only logs events and never touches the keypad buttons or the typed text.
@@ -249,7 +249,7 @@ Partial Public Class Main
             Button_State2_4.Text = Button_State2_3.Text
             Button_State2_3.Text = Button_State2_2.Text
             Button_State2_2.Text = Button_State2_1.Text
-            Button_State2_1.Text = "button " & char1 & char2 & tempflag
+            Button_State2_1.Text = "button " & char1 & char2 & state_text
 
 
         End If

@@ -11,7 +11,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub I2C_Write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2C_Write.Click
         Dim temp_data_char As Char
-        Dim temp_byte As Byte
+        Dim char_index As Byte
         Dim dev_addr As Byte
         Dim data_byte As Byte
         Dim com_byte As Byte
@@ -26,9 +26,9 @@ Partial Public Class Main
 
             ' Every character is checked without an early exit, so each invalid character raises
             ' its own message.
-            For temp_byte = 1 To 2   'Fix For valid input
+            For char_index = 1 To 2   'Fix For valid input
 
-                temp_data_char = GetChar(I2Cwrite_DEV_ADDR_HEX.Text, temp_byte)
+                temp_data_char = GetChar(I2Cwrite_DEV_ADDR_HEX.Text, char_index)
 
                 ' Accepts 0-9, a-f and A-F only.
                 If temp_data_char <> "0" And temp_data_char <> "1" And temp_data_char <> "2" And temp_data_char _
@@ -42,15 +42,15 @@ Partial Public Class Main
                     I2C_go = False
                     ' Positions count from the right: the first character is reported as HEX# 1
                     ' and the second as HEX# 0.
-                    MessageBox.Show("Please Enter the Correct Device Address at HEX# " + Convert.ToString(2 - temp_byte))
+                    MessageBox.Show("Please Enter the Correct Device Address at HEX# " + Convert.ToString(2 - char_index))
 
                 End If
 
             Next
 
-            For temp_byte = 1 To 2   'Fix For valid input
+            For char_index = 1 To 2   'Fix For valid input
 
-                temp_data_char = GetChar(I2Cwrite_Com_Byte_HEX.Text, temp_byte)
+                temp_data_char = GetChar(I2Cwrite_Com_Byte_HEX.Text, char_index)
 
                 If temp_data_char <> "0" And temp_data_char <> "1" And temp_data_char <> "2" And temp_data_char _
                         <> "3" And temp_data_char <> "4" And temp_data_char <> "4" And temp_data_char _
@@ -61,21 +61,21 @@ Partial Public Class Main
                         <> "B" And temp_data_char <> "C" And temp_data_char <> "D" And temp_data_char _
                         <> "E" And temp_data_char <> "F" Then
                     I2C_go = False
-                    MessageBox.Show("Please Enter the Correct Command Byte at HEX# " + Convert.ToString(2 - temp_byte))
+                    MessageBox.Show("Please Enter the Correct Command Byte at HEX# " + Convert.ToString(2 - char_index))
 
                 End If
 
             Next
 
-            For temp_byte = 1 To 8   'Fix For valid input
+            For char_index = 1 To 8   'Fix For valid input
 
-                temp_data_char = GetChar(I2Cwrite_Dat_Byte_BIN.Text, temp_byte)
+                temp_data_char = GetChar(I2Cwrite_Dat_Byte_BIN.Text, char_index)
 
                 If temp_data_char <> "0" And temp_data_char <> "1" Then
                     I2C_go = False
                     ' Bits are entered MSB first, so the leftmost character is reported as Bit# 7
                     ' and the rightmost as Bit# 0.
-                    MessageBox.Show("Please Enter the Correct Data Byte at Bit# " + Convert.ToString(8 - temp_byte))
+                    MessageBox.Show("Please Enter the Correct Data Byte at Bit# " + Convert.ToString(8 - char_index))
 
                 End If
 
@@ -118,7 +118,7 @@ Partial Public Class Main
 
     Private Sub I2C_Read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2C_Read.Click
         Dim temp_data_char As Char
-        Dim temp_byte As Byte
+        Dim char_index As Byte
         Dim dev_addr As Byte
         Dim data_byte As Byte
         Dim com_byte As Byte
@@ -127,9 +127,9 @@ Partial Public Class Main
         ' A read takes no data input, so only the address and command are checked.
         If I2Cread_Com_Byte_HEX.TextLength = 2 And I2Cread_DEV_ADDR_HEX.TextLength = 2 Then
 
-            For temp_byte = 1 To 2   'Fix For valid input
+            For char_index = 1 To 2   'Fix For valid input
 
-                temp_data_char = GetChar(I2Cread_DEV_ADDR_HEX.Text, temp_byte)
+                temp_data_char = GetChar(I2Cread_DEV_ADDR_HEX.Text, char_index)
 
                 If temp_data_char <> "0" And temp_data_char <> "1" And temp_data_char <> "2" And temp_data_char _
                         <> "3" And temp_data_char <> "4" And temp_data_char <> "4" And temp_data_char _
@@ -140,15 +140,15 @@ Partial Public Class Main
                         <> "B" And temp_data_char <> "C" And temp_data_char <> "D" And temp_data_char _
                         <> "E" And temp_data_char <> "F" Then
                     I2C_go = False
-                    MessageBox.Show("Please Enter the Correct Device Address at HEX# " + Convert.ToString(2 - temp_byte))
+                    MessageBox.Show("Please Enter the Correct Device Address at HEX# " + Convert.ToString(2 - char_index))
 
                 End If
 
             Next
 
-            For temp_byte = 1 To 2   'Fix For valid input
+            For char_index = 1 To 2   'Fix For valid input
 
-                temp_data_char = GetChar(I2Cread_Com_Byte_HEX.Text, temp_byte)
+                temp_data_char = GetChar(I2Cread_Com_Byte_HEX.Text, char_index)
 
                 If temp_data_char <> "0" And temp_data_char <> "1" And temp_data_char <> "2" And temp_data_char _
                         <> "3" And temp_data_char <> "4" And temp_data_char <> "4" And temp_data_char _
@@ -159,7 +159,7 @@ Partial Public Class Main
                         <> "B" And temp_data_char <> "C" And temp_data_char <> "D" And temp_data_char _
                         <> "E" And temp_data_char <> "F" Then
                     I2C_go = False
-                    MessageBox.Show("Please Enter the Correct Command Byte at HEX# " + Convert.ToString(2 - temp_byte))
+                    MessageBox.Show("Please Enter the Correct Command Byte at HEX# " + Convert.ToString(2 - char_index))
 
                 End If
 
